@@ -90,7 +90,7 @@ Public Class Form1
             Do
                 i = i + 1
                 Ergebnis_String = ReceiveSerialData(ComboBox1.SelectedItem, "rdl " & i & vbCrLf)
-                TextBox99.Text &= LogData_string_separation(Ergebnis_String) & vbCrLf
+                If Mid(Ergebnis_String, 1, 3) <> "end" Then TextBox99.Text &= LogData_string_separation(Ergebnis_String) & vbCrLf
             Loop Until Mid(Ergebnis_String, 1, 3) = "end"
             TextBox35.BackColor = Color.Green
             TextBox99.SelectionStart = TextBox99.TextLength

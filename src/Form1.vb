@@ -90,8 +90,9 @@ Public Class Form1
             Do
                 i = i + 1
                 Ergebnis_String = ReceiveSerialData(ComboBox1.SelectedItem, "rdl " & i & vbCrLf)
-                If Mid(Ergebnis_String, 1, 3) <> "end" Then TextBox99.Text &= LogData_string_separation(Ergebnis_String) & vbCrLf
-            Loop Until Mid(Ergebnis_String, 1, 3) = "end"
+                ' A reply without tabs is ReceiveSerialData's failure text: it is shown and ends the log.
+                If Mid(Ergebnis_String, 1, 3) <> "end" Then TextBox99.Text &= If(InStr(Ergebnis_String, vbTab) > 0, LogData_string_separation(Ergebnis_String), Ergebnis_String) & vbCrLf
+            Loop Until Mid(Ergebnis_String, 1, 3) = "end" Or InStr(Ergebnis_String, vbTab) = 0
             TextBox35.BackColor = Color.Green
             TextBox99.SelectionStart = TextBox99.TextLength
             TextBox99.ScrollToCaret()
@@ -258,6 +259,9 @@ Public Class Form1
         Catch ex As TimeoutException
             ' Output a warning message if the read timed out.
             data_string = "Error: Serial Port read timed out."
+        Catch ex As Exception
+            ' A busy or missing port cannot be opened.
+            data_string = "Error: " + ex.Message
         Finally
             If ELWA_SerialPort IsNot Nothing Then
                 ' Close the serial port.

@@ -87,6 +87,15 @@ Public Class DeviceTests
     End Sub
 
     <Fact>
+    Public Sub DataLogFromMissingPortShowsErrorAndEnds()
+        form.ComboBox1.Items.Add("COM9")
+        form.ComboBox1.SelectedItem = "COM9"
+        form.TextBox33.Text = "1"
+        form.Button5.PerformClick()
+        Assert.Matches("^Error: [^\t]+\r\n$", form.TextBox99.Text)
+    End Sub
+
+    <Fact>
     Public Sub ReceiveSerialDataAnswersWithoutPortAndWithEmptyReply()
         Assert.Equal("Zuerst COM-Port auswählen !!", form.ReceiveSerialData(Nothing, "rs" & vbCrLf))
         Assert.Equal("Zuerst COM-Port auswählen !!", form.ReceiveSerialData("", "rs" & vbCrLf))

@@ -35,10 +35,13 @@ Public Class Form1
         ' An empty selection fails this check, so no command is sent before a port is chosen.
         If Mid(ComboBox1.SelectedItem, 1, 3) <> "COM" Then
             MsgBox("Bitte erst den COM-Port suchen und in ComboBox festlegen")
+        ElseIf Val(TextBox34.Text) <= 0 Then
+            ' Val returns 0 for empty or non-numeric text, and a Windows Forms timer rejects an
+            ' interval below 1.
+            MsgBox("Bitte das Intervall in Sekunden eingeben")
         Else
             Label44.Visible = False
-            ' TextBox34 holds seconds: "2" gives 2000 ms. Val returns 0 for empty or non-numeric
-            ' text, and a Windows Forms timer rejects an interval below 1.
+            ' TextBox34 holds seconds: "2" gives 2000 ms.
             Timer1.Interval = Val(TextBox34.Text) * 1000
             Timer1.Enabled = True
             TextBox35.Visible = False

@@ -23,6 +23,21 @@ Public Class DeviceTests
         Assert.Equal("COM3", form.ComboBox1.SelectedItem)
     End Sub
 
+    ' Clicks the button and closes the message box that it shows; False where none was shown.
+    Private Function ClickShowsMessageBox(button As Button) As Boolean
+        Dim shown As Boolean = False
+        Dim closer As New Timer With {.Interval = 200, .Enabled = True}
+        AddHandler closer.Tick, Sub()
+                                    For Each box As Form In Application.OpenForms.Cast(Of Form).Where(Function(f) TypeOf f IsNot Form1).ToList()
+                                        shown = True
+                                        box.Close()
+                                    Next
+                                End Sub
+        button.PerformClick()
+        closer.Dispose()
+        Return shown
+    End Function
+
     <Fact>
     Public Sub PortSearchListsCom3AndLeavesIndicatorRed()
         form.Button1.PerformClick()
@@ -43,6 +58,9 @@ Public Class DeviceTests
     <Fact>
     Public Sub CurrentDataPollsAtTypedIntervalIntoFields()
         ChoosePort()
+        form.TextBox34.Text = ""
+        Assert.True(ClickShowsMessageBox(form.Button2))
+        Assert.False(form.Timer1.Enabled)
         form.TextBox34.Text = "1"
         form.Button2.PerformClick()
         Assert.True(form.Timer1.Enabled)

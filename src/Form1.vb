@@ -21,7 +21,7 @@ Public Class Form1
         TextBox36.BackColor = Color.Red
         Label44.Visible = False
         For Each sp As String In My.Computer.Ports.SerialPortNames
-            ComboBox1.Items.Add(sp)
+            If Not ComboBox1.Items.Contains(sp) Then ComboBox1.Items.Add(sp)
         Next
         ' Turns the indicator green only if an item is already selected; a freshly filled list has
         ' none.

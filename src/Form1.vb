@@ -274,7 +274,7 @@ Public Class Form1
         Return data_string
     End Function
 
-    Private Sub TextBox1_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextBox33.KeyPress
+    Private Sub TextBox33_KeyPress_1(sender As Object, e As KeyPressEventArgs) Handles TextBox33.KeyPress
         Dim K As Integer = Asc(e.KeyChar)
 
         ' Only digits (48 to 57) and backspace (8) pass; every other key is swallowed. Both
